@@ -1,0 +1,24 @@
+' Stand-in for the Windows script control (COM class MSScriptControl.ScriptControl), which is not
+' to be had here. It keeps the two members the program calls and evaluates plain arithmetic
+' (+ - * / and brackets) for real through System.Data.DataTable.Compute.
+
+Namespace MSScriptControl
+
+    Public Interface ScriptControl
+        Property Language As String
+        Function Eval(ByVal Expression As String) As Object
+    End Interface
+
+    Public Class ScriptControlClass
+        Implements ScriptControl
+
+        Private ReadOnly Table As New System.Data.DataTable()
+
+        Public Property Language As String Implements ScriptControl.Language
+
+        Public Function Eval(ByVal Expression As String) As Object Implements ScriptControl.Eval
+            Return Table.Compute(Expression, "")
+        End Function
+    End Class
+
+End Namespace
