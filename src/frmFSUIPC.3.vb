@@ -324,41 +324,59 @@ Partial Public Class frmFSUIPC
 
             ' When there are no .cfg files, NewFile is Nothing and opening it throws, reported as
             ' Load Error (4).
-            FileStream = File.OpenText(NewFile)
-            FileStream.BaseStream.Seek(0, SeekOrigin.Begin)
-            ' Row 0 of the layout is a header. Layout rows fill slots from index 1, and each row
-            ' needs at least 7 fields.
-            X = 1
-            I = 0
-            While FileStream.Peek > -1
-                'Read the next line
-                ReadContents = FileStream.ReadLine()
-
-                'Split out each element and assign it to it's proper set of variables
-                SplitOut = Split(ReadContents, ",")
-
-                If I >= 1 Then
-                    Num(X) = Trim(SplitOut(0))
-                    ' Cat is left untrimmed so a saved Custom entry keeps its leading spaces and
-                    ' still matches the list item exactly.
-                    Cat(X) = SplitOut(1)
-                    Descr(X) = Trim(SplitOut(2))
-                    Offset(X) = Trim(SplitOut(3))
-                    Calc(X) = Trim(SplitOut(4))
-                    Type(X) = Trim(SplitOut(5))
-                    Bytes(X) = Trim(SplitOut(6))
-                    X = X + 1
-                End If
-
-                I = I + 1
-            End While
-
-            FileStream.Close()
+            ReadLayout(NewFile)
 
         Catch ex As Exception
             MsgBox("Load Error (4) - " & ex.Message)
         End Try
 
+        ShowLayout()
+
+
+    End Sub
+
+    ''' <summary>
+    ''' Reads a saved layout (.cfg) into the row arrays. Load reads the newest one at start and
+    ''' Open reads the chosen one.
+    ''' </summary>
+    Private Sub ReadLayout(ByVal NewFile As String)
+        FileStream = File.OpenText(NewFile)
+        FileStream.BaseStream.Seek(0, SeekOrigin.Begin)
+        ' Row 0 of the layout is a header. Layout rows fill slots from index 1, and each row
+        ' needs at least 7 fields.
+        X = 1
+        I = 0
+        While FileStream.Peek > -1
+            'Read the next line
+            ReadContents = FileStream.ReadLine()
+
+            'Split out each element and assign it to it's proper set of variables
+            SplitOut = Split(ReadContents, ",")
+
+            If I >= 1 Then
+                Num(X) = Trim(SplitOut(0))
+                ' Cat is left untrimmed so a saved Custom entry keeps its leading spaces and
+                ' still matches the list item exactly.
+                Cat(X) = SplitOut(1)
+                Descr(X) = Trim(SplitOut(2))
+                Offset(X) = Trim(SplitOut(3))
+                Calc(X) = Trim(SplitOut(4))
+                Type(X) = Trim(SplitOut(5))
+                Bytes(X) = Trim(SplitOut(6))
+                X = X + 1
+            End If
+
+            I = I + 1
+        End While
+
+        FileStream.Close()
+    End Sub
+
+    ''' <summary>
+    ''' Sets the eight rows from the row arrays. Each category is set first, because choosing it
+    ''' clears the row and fills its description list.
+    ''' </summary>
+    Private Sub ShowLayout()
         'Display default FSUIPC Monitor Frame
         cbxCat1.Text = Cat(1)
         cbxDescr1.Text = Descr(1)
@@ -415,8 +433,6 @@ Partial Public Class frmFSUIPC
         tbxCalc8.Text = Calc(8)
         cbxType8.Text = Type(8)
         tbxBytes8.Text = Bytes(8)
-
-
     End Sub
 
     Private Sub ToolStripExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripExit.Click

@@ -82,6 +82,18 @@ Partial Public Class frmFSUIPC
     End Sub
 
     ''' <summary>
+    ''' Loads the chosen layout into the eight rows, as Load does with the newest one.
+    ''' </summary>
+    Private Sub OpenFileDialog1_FileOk(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles OpenFileDialog1.FileOk
+        Try
+            ReadLayout(OpenFileDialog1.FileName)
+        Catch ex As Exception
+            MsgBox("Open Error - " & ex.Message)
+        End Try
+        ShowLayout()
+    End Sub
+
+    ''' <summary>
     ''' Emptying a row's category clears its other fields so no stale offset is saved or sent. The
     ''' Bytes box is left as it is.
     ''' </summary>

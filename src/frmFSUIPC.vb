@@ -65,7 +65,7 @@ Partial Public Class frmFSUIPC
     Friend WithEvents Label24 As System.Windows.Forms.Label
 
     Public Licensed As Integer = 0 ' Set to 1 to Test Registered Scenario
-    Private Password As String = "PASSWORD_PLACEHOLDER"
+    Private Password As String = "Rnf!2008"
     Private ext As String
     Private mainpath As String
     Private n As Integer

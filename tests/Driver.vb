@@ -1,4 +1,4 @@
-' Test helper: a data folder and a simulator offset area of their own for each test, the
+' Test helper: a data folder with the shipped catalogue and a simulator offset area of their own for each test, the
 ' program's message boxes answered and recorded, and the form's own handlers called by name.
 
 Imports System.Reflection
@@ -17,6 +17,7 @@ Public Class Driver
     Public Sub New(Optional ByVal licence As String = Nothing)
         Directory.CreateDirectory(DataDir)
         File.WriteAllBytes(SimFile, New Byte(65535) {})
+        File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "renrifen.dll"), Path.Combine(DataDir, "renrifen.dll"))
         Environment.SetEnvironmentVariable("XDG_CONFIG_HOME", Root)
         Environment.SetEnvironmentVariable("FSUIPC_SIM_FILE", SimFile)
         If licence IsNot Nothing Then File.WriteAllText(Path.Combine(DataDir, "license.lic"), licence)
@@ -31,9 +32,9 @@ Public Class Driver
     End Function
 
     ''' <summary>Calls one of the form's private handlers, such as "btnPlay_Click".</summary>
-    Public Shared Sub Handle(ByVal target As Object, ByVal handler As String)
+    Public Shared Sub Handle(ByVal target As Object, ByVal handler As String, Optional ByVal e As EventArgs = Nothing)
         Dim method As MethodInfo = target.GetType().GetMethod(handler, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public)
-        method.Invoke(target, New Object() {target, EventArgs.Empty})
+        method.Invoke(target, New Object() {target, If(e, EventArgs.Empty)})
     End Sub
 
     Public Shared Sub Pump(Optional ByVal milliseconds As Integer = 100)
