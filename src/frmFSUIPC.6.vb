@@ -305,6 +305,8 @@ Partial Public Class frmFSUIPC
                     ' In this Short bit branch the bit index comes from the text box. Radios is
                     ' tested first, so a Radios offset with a bit suffix never reaches this line.
                     Offset_BitArray(X).Value(tbxOffsetSend1.Text.Substring(5, 1)) = tbxSendData.Text
+                ElseIf tbxOffsetSend1.Text.EndsWith("7CC") And tbxSendData.Text >= 180 Then
+                    Offset_Short(X).Value = Int(-sc.Eval((360 - tbxSendData.Text) & FormulaSend1))
                 Else
                     Offset_Short(X).Value = sc.Eval(tbxSendData.Text + FormulaSend1)
                 End If
@@ -362,6 +364,8 @@ Partial Public Class frmFSUIPC
                     ' In row 2 the Short bit index is read from Offset(X). Row 1 reads it from
                     ' tbxOffsetSend1.
                     Offset_BitArray(X).Value(Offset(X).Substring(5, 1)) = tbxSendData2.Text
+                ElseIf tbxOffsetSend2.Text.EndsWith("7CC") And tbxSendData2.Text >= 180 Then
+                    Offset_Short(X).Value = Int(-sc.Eval((360 - tbxSendData2.Text) & FormulaSend2))
                 Else
                     Offset_Short(X).Value = sc.Eval(tbxSendData2.Text + FormulaSend2)
                 End If
