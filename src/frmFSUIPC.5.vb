@@ -237,6 +237,14 @@ Partial Public Class frmFSUIPC
         System.Diagnostics.Process.Start("http://www.flightsim-tools.example")
     End Sub
 
+    Private Sub EmailTechnicalSupportToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EmailTechnicalSupportToolStripMenuItem.Click
+        System.Diagnostics.Process.Start("mailto:support@flightsim-tools.example")
+    End Sub
+
+    Private Sub AboutToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutToolStripMenuItem.Click
+        MsgBox(My.Application.Info.Title & " " & My.Application.Info.Version.ToString(), MsgBoxStyle.Information, "About")
+    End Sub
+
     Private Sub TabPageView_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles TabPageView.Enter
 
         If FirstTime = 0 Then ' Just once....
