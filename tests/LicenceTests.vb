@@ -66,7 +66,7 @@ Public Class LicenceTests
     End Sub
 
     <Fact>
-    Public Sub AboutAndKeepOnTop()
+    Public Sub AboutKeepOnTopAndExit()
         Using sim As New Driver("Demo User" & vbCrLf)
             Dim form = StartMain()
             sim.Messages.Clear()
@@ -78,6 +78,9 @@ Public Class LicenceTests
             Assert.True(form.TopMost)
             form.CheckBox1.Checked = False
             Assert.False(form.TopMost)
+
+            Driver.Handle(form, "ToolStripExit_Click")
+            Assert.True(form.IsDisposed)
         End Using
     End Sub
 End Class
