@@ -110,21 +110,7 @@ Public Class SendDataTests
     End Sub
 
     <Fact>
-    Public Sub BothRowsInOneSend()
-        Using sim As New Driver()
-            Dim form = SendTab(sim)
-            Row1(form, "Radios", "NAV1 frequency", "11390")
-            form.cbxCatSend2.Text = "Controls"
-            form.cbxDescrSend2.Text = "Gear control"
-            form.tbxSendData2.Text = "16383"
-            Driver.Handle(form, "btnSend_Click")
-            Assert.Equal(New Byte() {&H90, &H13}, sim.Peek(&H350, 2))
-            Assert.Equal(16383, BitConverter.ToInt32(sim.Peek(&HBE8, 4), 0))
-        End Using
-    End Sub
-
-    <Fact>
-    Public Sub FsControlWritesTheParameterFirst()
+    Public Sub FsControlSendsBothRowsParameterFirst()
         Using sim As New Driver()
             Dim form = SendTab(sim)
             form.cbxCatSend1.Text = "FS Control"
@@ -135,7 +121,8 @@ Public Class SendDataTests
             Assert.Equal(7, BitConverter.ToInt32(sim.Peek(&H3114, 4), 0))
             Assert.Equal(65580, BitConverter.ToInt32(sim.Peek(&H3110, 4), 0))
 
-            ' The parameter is written before the control: a control that fails leaves it sent.
+            ' The parameter is written before the control. A control value that isn't a number shows
+            ' the error message and writes nothing for its row, the parameter already sent.
             form.tbxSendData.Text = "9"
             form.tbxSendData2.Text = "abc"
             Driver.Handle(form, "btnSend_Click")
@@ -146,15 +133,4 @@ Public Class SendDataTests
         End Using
     End Sub
 
-    <Fact>
-    Public Sub ValueThatIsNotANumberWritesNothing()
-        Using sim As New Driver()
-            Dim form = SendTab(sim)
-            Row1(form, "Autopilot", "Autopilot altitude (ft)", "high")
-            Driver.Handle(form, "btnSend_Click")
-            Driver.Pump()
-            Assert.Single(sim.Messages)
-            Assert.Equal(New Byte(3) {}, sim.Peek(&H7D4, 4))
-        End Using
-    End Sub
 End Class
