@@ -340,8 +340,10 @@ Partial Public Class frmFSUIPC
         ' on every later visit even if all slots are cleared.
         If Blank = 1 Then
             FSUIPC_Defaults()
-            ' Passes Nothing for both sender and e.
-            btnPlay_Click(Nothing, Nothing) ' This starts the timer.
+            If DataPaused = 0 Then
+                ' Passes Nothing for both sender and e.
+                btnPlay_Click(Nothing, Nothing) ' This starts the timer.
+            End If
         Else
             RefreshData()
         End If
@@ -349,8 +351,7 @@ Partial Public Class frmFSUIPC
         ' This is reached only after a successful open, or when the link was already opened on an
         ' earlier visit.
         FirstTime = 1 ' Don't do all that again in the future.
-        ' A paused state set through the play handler above is respected here, so the timer is
-        ' only forced on when not paused.
+        ' A paused view stays paused: neither the play handler above nor this starts the timer.
         If DataPaused = 0 Then ' Don't start the timer if it's already paused..
             Timer1.Enabled = True
         End If

@@ -89,7 +89,7 @@ Partial Public Class frmFSUIPC
                     End If
 
                     ' The counterpart of btnSend_Click's rule for headings of 180 and more.
-                    If Offset(X).EndsWith("7CC") And Offset_Calc(X) < 0 Then Offset_Calc(X) = Offset_Calc(X) + 360
+                    If Offset(X).EndsWith("7CC") AndAlso Offset_Calc(X) < 0 Then Offset_Calc(X) = Offset_Calc(X) + 360
                 End If
 
                 TabPageView.Controls("lblDescr" & X).Text = Descr(X)

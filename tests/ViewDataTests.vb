@@ -61,6 +61,14 @@ Public Class ViewDataTests
             Driver.Pump(300)
             Assert.Equal("16384", form.lblRaw1.Text)
 
+            ' A click on Refresh first brings the focus back into the page, which raises its Enter.
+            Driver.Handle(form, "TabPageView_Enter")
+            Driver.Pump(300)
+            Assert.False(form.Timer1.Enabled)
+            Assert.True(form.btnPlay.Visible And form.btnRefresh.Visible)
+            Assert.False(form.btnPause.Visible)
+            Assert.Equal("16384", form.lblRaw1.Text)
+
             Driver.Handle(form, "btnRefresh_Click")
             Assert.Equal("8192", form.lblRaw1.Text)
             Assert.Equal("45", form.lblCalc1.Text)
@@ -70,6 +78,31 @@ Public Class ViewDataTests
             Assert.True(form.Timer1.Enabled)
             form.TabControl1.SelectedTab = form.TabPageSettings
             Assert.False(form.Timer1.Enabled)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub StringAndLargeWholeNumberRowsShowBesideTheOthers()
+        Using sim As New Driver()
+            Dim form = sim.Start()
+            TwoRows(form)
+            form.cbxCat3.Text = "Aircraft"
+            form.cbxDescr3.Text = "Aircraft title"
+            form.cbxCat4.Text = "Position"
+            form.cbxDescr4.Text = "Heading true (deg)"
+            sim.Poke(&H7CC, BitConverter.GetBytes(CShort(16384)))
+            sim.Poke(&H3D00, Text.Encoding.ASCII.GetBytes("Cessna 172"))
+            sim.Poke(&H580, BitConverter.GetBytes(1073741824))
+            sim.Messages.Clear()
+
+            form.TabControl1.SelectedTab = form.TabPageView
+            Driver.Pump(400)
+
+            Assert.Empty(sim.Messages)
+            Assert.Equal("90", form.lblCalc1.Text)
+            Assert.Equal({"Cessna 172", "Cessna 172"}, {form.lblRaw3.Text, form.lblCalc3.Text})
+            Assert.Equal("90", form.lblCalc4.Text)
+            Assert.True(form.Timer1.Enabled)
         End Using
     End Sub
 
