@@ -21,14 +21,14 @@ Partial Public Class frmFSUIPC
     End Sub
 
     Public Sub Decrypt(ByVal inName As String, ByVal outName As String)
+        Dim fin As FileStream = Nothing
+        Dim fout As FileStream = Nothing
         Try
             Dim desEncrypt As DESCryptoServiceProvider
             Dim encryptStream As CryptoStream
-            Dim fin As FileStream
-            Dim fout As FileStream
             Dim readByte As Integer
             Dim out(4096) As Byte
-            Dim length As Long = 8
+            Dim length As Long = 0
             fin = New FileStream(inName, FileMode.Open, FileAccess.Read)
             fout = New FileStream(outName, FileMode.OpenOrCreate, FileAccess.Write) ' this will be the decrypted file
             fout.SetLength(0)
@@ -47,6 +47,9 @@ Partial Public Class frmFSUIPC
             encryptStream.Close()
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            If fin IsNot Nothing Then fin.Close()
+            If fout IsNot Nothing Then fout.Close()
         End Try
     End Sub
 

@@ -259,13 +259,12 @@ Partial Public Class frmFSUIPC
 
             FS_Count = FS - 1
 
-            FileStream.Close()
-            ' The CSV is deleted only when the whole file was read. An exception above skips this
-            ' line.
-            System.IO.File.Delete(AppDir & "\renrifen.csv")
-
         Catch ex As Exception
             MsgBox("Load Error (3) - " & ex.Message)
+        Finally
+            ' The reader is closed and the decrypted CSV deleted even when a row above throws.
+            If FileStream IsNot Nothing Then FileStream.Close()
+            If File.Exists(AppDir & "\renrifen.csv") Then System.IO.File.Delete(AppDir & "\renrifen.csv")
         End Try
 
         ' Items added after this point are appended rather than sorted in. This keeps Custom and
@@ -346,30 +345,32 @@ Partial Public Class frmFSUIPC
         ' needs at least 7 fields.
         X = 1
         I = 0
-        While FileStream.Peek > -1
-            'Read the next line
-            ReadContents = FileStream.ReadLine()
+        Try
+            While FileStream.Peek > -1
+                'Read the next line
+                ReadContents = FileStream.ReadLine()
 
-            'Split out each element and assign it to it's proper set of variables
-            SplitOut = Split(ReadContents, ",")
+                'Split out each element and assign it to it's proper set of variables
+                SplitOut = Split(ReadContents, ",")
 
-            If I >= 1 Then
-                Num(X) = Trim(SplitOut(0))
-                ' Cat is left untrimmed so a saved Custom entry keeps its leading spaces and
-                ' still matches the list item exactly.
-                Cat(X) = SplitOut(1)
-                Descr(X) = Trim(SplitOut(2))
-                Offset(X) = Trim(SplitOut(3))
-                Calc(X) = Trim(SplitOut(4))
-                Type(X) = Trim(SplitOut(5))
-                Bytes(X) = Trim(SplitOut(6))
-                X = X + 1
-            End If
+                If I >= 1 Then
+                    Num(X) = Trim(SplitOut(0))
+                    ' Cat is left untrimmed so a saved Custom entry keeps its leading spaces and
+                    ' still matches the list item exactly.
+                    Cat(X) = SplitOut(1)
+                    Descr(X) = Trim(SplitOut(2))
+                    Offset(X) = Trim(SplitOut(3))
+                    Calc(X) = Trim(SplitOut(4))
+                    Type(X) = Trim(SplitOut(5))
+                    Bytes(X) = Trim(SplitOut(6))
+                    X = X + 1
+                End If
 
-            I = I + 1
-        End While
-
-        FileStream.Close()
+                I = I + 1
+            End While
+        Finally
+            FileStream.Close()
+        End Try
     End Sub
 
     ''' <summary>

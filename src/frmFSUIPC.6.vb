@@ -172,7 +172,7 @@ Partial Public Class frmFSUIPC
     End Sub
 
     Private Sub ContentsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ContentsToolStripMenuItem.Click
-        ' The help file path is built from the current working directory at the time of the click,
+        ' The help file path is built from CurDir, the working directory when the form loaded,
         ' not from AppDir.
         System.Diagnostics.Process.Start(CurDir + "\Monitor FSUIPC Data Incl Send.chm")
     End Sub

@@ -26,6 +26,26 @@ Public Class SettingsTests
     End Sub
 
     <Fact>
+    Public Sub CatalogueIsReadToItsLastBlock()
+        Using sim As New Driver()
+            Dim key = sim.Start().TheKey
+            ' 4,100 bytes encrypt to 4,104: the last block lies past the first 4,096-byte read.
+            Dim rows As New Text.StringBuilder("Offset,Descr,Type,Type1,Bytes,Cat,Calc,Active,Min,Max,Compass,Switch,On,Off" & vbCrLf)
+            While rows.Length < 4000
+                rows.Append("0BC8,Bulk row,Int16,Int16,2,Bulk,,1,0,0,0,0,0,0" & vbCrLf)
+            End While
+            rows.Append("0BCA,Tail row,Int16,Int16,2,Tail,,1,0,0,0,0,0,0".PadRight(4100 - rows.Length))
+            Using des As New Security.Cryptography.DESCryptoServiceProvider,
+                  catalogue As New FileStream(Path.Combine(sim.DataDir, "renrifen.dll"), FileMode.Create),
+                  crypt As New Security.Cryptography.CryptoStream(catalogue, des.CreateEncryptor(key, New Byte(7) {}), Security.Cryptography.CryptoStreamMode.Write)
+                crypt.Write(Text.Encoding.ASCII.GetBytes(rows.ToString()), 0, 4100)
+            End Using
+            Assert.Equal(4104, New FileInfo(Path.Combine(sim.DataDir, "renrifen.dll")).Length)
+            Assert.Contains("Tail", Items(sim.Start().cbxCat1))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub CategoryDescriptionAndSearch()
         Using sim As New Driver()
             Dim form = sim.Start()
