@@ -23,18 +23,18 @@ Partial Public Class frmFSUIPC
             AppDir = System.Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\" & "Renrifen\Monitor FSUIPC Data"
 
             'Verify registration details
-            FileStream = File.OpenText(AppDir & "\license.lic")
-            FileStream.BaseStream.Seek(0, SeekOrigin.Begin)
+            FileReader = File.OpenText(AppDir & "\license.lic")
+            FileReader.BaseStream.Seek(0, SeekOrigin.Begin)
             X = 0
-            While FileStream.Peek > -1
-                ReadContents = FileStream.ReadLine()
+            While FileReader.Peek > -1
+                ReadContents = FileReader.ReadLine()
 
                 If X = 0 Then EmailAddress = ReadContents
                 If X = 1 Then LicenseKey = ReadContents
 
                 X = X + 1
             End While
-            FileStream.Close()
+            FileReader.Close()
 
         Catch ex As Exception
             MsgBox("Load Error (1) - " & ex.Message)
@@ -202,16 +202,16 @@ Partial Public Class frmFSUIPC
 
             'FS Data
 
-            FileStream = File.OpenText(AppDir & "\renrifen.csv")
-            FileStream.BaseStream.Seek(0, SeekOrigin.Begin)
+            FileReader = File.OpenText(AppDir & "\renrifen.csv")
+            FileReader.BaseStream.Seek(0, SeekOrigin.Begin)
             ' Row 0 is a header and is skipped, so catalogue entries start at index 1. For
             ' example, a header plus 120 rows leaves FS at 121 and FS_Count at 120.
             FS = 0
-            While FileStream.Peek > -1
+            While FileReader.Peek > -1
                 CategoryExists = 0
 
                 'Read the next line
-                ReadContents = FileStream.ReadLine()
+                ReadContents = FileReader.ReadLine()
 
                 'Split out each element and assign it to it's proper set of variables
                 SplitOut = Split(ReadContents, ",")
@@ -263,7 +263,7 @@ Partial Public Class frmFSUIPC
             MsgBox("Load Error (3) - " & ex.Message)
         Finally
             ' The reader is closed and the decrypted CSV deleted even when a row above throws.
-            If FileStream IsNot Nothing Then FileStream.Close()
+            If FileReader IsNot Nothing Then FileReader.Close()
             If File.Exists(AppDir & "\renrifen.csv") Then System.IO.File.Delete(AppDir & "\renrifen.csv")
         End Try
 
@@ -339,16 +339,16 @@ Partial Public Class frmFSUIPC
     ''' Open reads the chosen one.
     ''' </summary>
     Private Sub ReadLayout(ByVal NewFile As String)
-        FileStream = File.OpenText(NewFile)
-        FileStream.BaseStream.Seek(0, SeekOrigin.Begin)
+        FileReader = File.OpenText(NewFile)
+        FileReader.BaseStream.Seek(0, SeekOrigin.Begin)
         ' Row 0 of the layout is a header. Layout rows fill slots from index 1, and each row
         ' needs at least 7 fields.
         X = 1
         I = 0
         Try
-            While FileStream.Peek > -1
+            While FileReader.Peek > -1
                 'Read the next line
-                ReadContents = FileStream.ReadLine()
+                ReadContents = FileReader.ReadLine()
 
                 'Split out each element and assign it to it's proper set of variables
                 SplitOut = Split(ReadContents, ",")
@@ -369,7 +369,7 @@ Partial Public Class frmFSUIPC
                 I = I + 1
             End While
         Finally
-            FileStream.Close()
+            FileReader.Close()
         End Try
     End Sub
 

@@ -83,11 +83,7 @@ Partial Public Class frmFSUIPC
     Private Y As Integer
     Private R As Integer
 
-    ''' <summary>
-    ''' Inside this class, the name FileStream refers to this field and not to System.IO.FileStream,
-    ''' so that type must be written with its full name here.
-    ''' </summary>
-    Private FileStream As StreamReader
+    Private FileReader As StreamReader
     Private ReadContents As String
     Private I As Integer
     Private SplitOut As Array
@@ -130,16 +126,8 @@ Partial Public Class frmFSUIPC
     Private Num(0 To 11) As Integer
     Private Cat(0 To 11) As String
     Private Descr(0 To 11) As String
-    ''' <summary>
-    ''' This field hides the FSUIPC Offset type by name inside the class. For that reason the typed
-    ''' arrays below spell out FSUIPC.Offset(Of ...) in full.
-    ''' </summary>
     Private Offset(0 To 11) As String
     Private Calc(0 To 11) As String
-    ''' <summary>
-    ''' This field hides System.Type inside the class, so any use of that type here needs the
-    ''' qualified name.
-    ''' </summary>
     Private Type(0 To 11) As String
     Private Bytes(0 To 11) As String
 
