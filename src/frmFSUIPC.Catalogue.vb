@@ -24,27 +24,27 @@ Partial Public Class frmFSUIPC
         Dim fin As FileStream = Nothing
         Dim fout As FileStream = Nothing
         Try
-            Dim desEncrypt As DESCryptoServiceProvider
-            Dim encryptStream As CryptoStream
-            Dim readByte As Integer
+            Dim des As DESCryptoServiceProvider
+            Dim decryptStream As CryptoStream
+            Dim bytesRead As Integer
             Dim out(4096) As Byte
             Dim length As Long = 0
             fin = New FileStream(inName, FileMode.Open, FileAccess.Read)
             fout = New FileStream(outName, FileMode.OpenOrCreate, FileAccess.Write) ' this will be the decrypted file
             fout.SetLength(0)
             Dim inLength = fin.Length
-            desEncrypt = New DESCryptoServiceProvider
-            encryptStream = New CryptoStream(fout, desEncrypt.CreateDecryptor(Me.TheKey, Me.Vector), _
+            des = New DESCryptoServiceProvider
+            decryptStream = New CryptoStream(fout, des.CreateDecryptor(Me.TheKey, Me.Vector), _
                                         CryptoStreamMode.Write) 'get the input stream into cryptographic stream and write it to output stream
 
             While (length < inLength)
-                'read encrypted input filestream to readBuffer as Output and write it to output stream, i.e. file
-                readByte = fin.Read(out, 0, 4096)
-                encryptStream.Write(out, 0, readByte)
-                length = Convert.ToInt32(length + (readByte / desEncrypt.BlockSize) * desEncrypt.BlockSize)
-                Console.WriteLine("Processed {0} bytes, {1} bytes total", readByte, length)
+                'read encrypted input filestream into out and write it to output stream, i.e. file
+                bytesRead = fin.Read(out, 0, 4096)
+                decryptStream.Write(out, 0, bytesRead)
+                length = length + bytesRead
+                Console.WriteLine("Processed {0} bytes, {1} bytes total", bytesRead, length)
             End While
-            encryptStream.Close()
+            decryptStream.Close()
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
