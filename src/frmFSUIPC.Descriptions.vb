@@ -331,14 +331,14 @@ Partial Public Class frmFSUIPC
         ' Stops at the first slot with a description. Other fields in a slot do not count.
         For X = 1 To 8
             If Not Descr(X) = "" Then
-                Blank = 1
+                NotBlank = 1
                 Exit For
             End If
         Next
 
-        ' Because Blank is not cleared above, once any visit finds a filled slot, this branch runs
+        ' Because NotBlank is not cleared above, once any visit finds a filled slot, this branch runs
         ' on every later visit even if all slots are cleared.
-        If Blank = 1 Then
+        If NotBlank = 1 Then
             FSUIPC_Defaults()
             If DataPaused = 0 Then
                 ' Passes Nothing for both sender and e.

@@ -186,7 +186,7 @@ Partial Public Class frmFSUIPC
 
     End Sub
 
-    Private Sub ToolStripOpen_Click1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripOpen.Click
+    Private Sub ToolStripOpen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripOpen.Click
         OpenFileDialog1.InitialDirectory = AppDir
         ' The file name is cleared so the dialog does not offer the last file. Save keeps its
         ' previous name.
@@ -194,12 +194,12 @@ Partial Public Class frmFSUIPC
         OpenFileDialog1.ShowDialog()
     End Sub
 
-    Private Sub ToolStripSave_Click1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripSave.Click
+    Private Sub ToolStripSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripSave.Click
         SaveFileDialog1.InitialDirectory = AppDir
         SaveFileDialog1.ShowDialog()
     End Sub
 
-    Private Sub ToolStripNew_Click1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripNew.Click
+    Private Sub ToolStripNew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripNew.Click
         ' Resetting the selection empties the category text, and the TextChanged handlers then
         ' clear the rest of each row. Rows that are already empty are skipped.
         If cbxCat1.Text <> "" Then cbxCat1.SelectedIndex = -1

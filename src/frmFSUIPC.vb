@@ -75,7 +75,7 @@ Partial Public Class frmFSUIPC
     Private Vector() As Byte = {0, 0, 0, 0, 0, 0, 0, 0}
     Private DataPaused As Integer = 0
     Private FirstTime As Integer = 0
-    Private Blank As Integer = 0
+    Private NotBlank As Integer = 0
     Private CurDir As String
     Private AppDir As String
 

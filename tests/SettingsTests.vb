@@ -90,7 +90,7 @@ Public Class SettingsTests
 
             form.SaveFileDialog1.FileName = Path.Combine(sim.DataDir, "mine.cfg")
             Driver.Handle(form, "SaveFileDialog1_FileOk", New ComponentModel.CancelEventArgs())
-            Driver.Handle(form, "ToolStripNew_Click1")
+            Driver.Handle(form, "ToolStripNew_Click")
             Assert.Equal("", form.cbxDescr1.Text & form.tbxOffset2.Text & form.cbxDescr8.Text)
 
             form.OpenFileDialog1.FileName = Path.Combine(sim.DataDir, "mine.cfg")
