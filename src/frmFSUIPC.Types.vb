@@ -6,7 +6,6 @@ Imports System.Security.Cryptography
 
 Partial Public Class frmFSUIPC
     Inherits System.Windows.Forms.Form
-    'All form variables here
 
 
     Private Sub cbxTypeSend1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbxTypeSend1.SelectedIndexChanged
